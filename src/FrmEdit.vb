@@ -15,7 +15,7 @@ Public Class FrmEdit
     End Sub
 
 
-    Private Sub FrmEdit_Load(sender As [Object], e As EventArgs) Handles MyBase.Load
+    Private Sub FrmEdit_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.ControlBox = False
         Me.Text = ""
         LblCaution.Text = ""                                                ' ===> 2011/11/07
