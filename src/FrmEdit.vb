@@ -2,7 +2,7 @@ Public Class FrmEdit
     ''' <summary>
     ''' Set only by a registered edit; closing saves the file only when true.
     ''' </summary>
-    Dim flg As Boolean                                                  ' ===> 2011/11/07
+    Dim dataChanged As Boolean                                          ' ===> 2011/11/07
 
     Protected Overrides Sub WndProc(ByRef m As Message)
         MyBase.WndProc(m)
@@ -31,7 +31,7 @@ Public Class FrmEdit
         TBName.Text = ""
         TBURL.Text = ""
 
-        flg = False                                                         ' ===> 2011/11/07
+        dataChanged = False                                                 ' ===> 2011/11/07
     End Sub
 
     Private Sub LBxEdit_MouseDoubleClick(sender As Object, e As MouseEventArgs) Handles LBxEdit.MouseDoubleClick
@@ -61,11 +61,11 @@ Public Class FrmEdit
         ' Needs a fresh double-click before registering again.
         BtnEdit.Enabled = False
 
-        flg = True                                                      'データが変更されたかを判断 '追加 '移動 ===> 2011/11/07
+        dataChanged = True                                              'データが変更されたかを判断 '追加 '移動 ===> 2011/11/07
     End Sub
 
     Private Sub BtnEnd_Click(sender As System.Object, e As System.EventArgs) Handles BtnEnd.Click
-        If flg = True Then                                      '移動 追加　===> 2011/11/07
+        If dataChanged = True Then                              '移動 追加　===> 2011/11/07
             IniFileSave()                                       'ファイル出力
         End If
 
